@@ -1,0 +1,13 @@
+Public Class frmDisclaimer
+
+    Private Sub frmDisclaimer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The path is relative to the working directory.
+        RichTextBox1.LoadFile("mortality.rtf")
+        RichTextBox1.BackColor = Color.White
+    End Sub
+
+    Private Sub RichTextBox1_LinkClicked(sender As Object, e As LinkClickedEventArgs) Handles RichTextBox1.LinkClicked
+        ' Hands the link to the shell, which opens its default handler.
+        System.Diagnostics.Process.Start(e.LinkText)
+    End Sub
+End Class
