@@ -1,0 +1,7 @@
+''' <summary>
+''' The renderer that Form1 gives its menu strip.
+''' </summary>
+Public Class clsMenuRenderer
+    Inherits ToolStripProfessionalRenderer
+
+End Class

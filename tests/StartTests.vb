@@ -1,0 +1,25 @@
+Public Class StartTests
+
+    <Fact>
+    Sub MainWindowOpensOnUnitedStates2020WithItsTotals()
+        Dim f = ShowForm1()
+        Try
+            Dim jurisdictions = {"California", "Texas", "United States"}
+            Assert.Equal(jurisdictions, f.cbJursidictgion.Items.Cast(Of String).OrderBy(Function(j) j))
+            Assert.Equal(jurisdictions, f.cbJursidictgion1.Items.Cast(Of String).OrderBy(Function(j) j))
+            Assert.Equal("United States", f.cbJursidictgion.SelectedItem)
+            Assert.Equal("2020", f.cbYear.SelectedItem)
+
+            Dim expected = FromDatabase("United States", 2020)
+            Assert.Equal(expected.Rows, f.dgv.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            For i As Integer = 0 To 14
+                Assert.Equal(expected.Sums(i).ToString, f.Controls.Find("lblTotal" & i, True)(0).Text)
+            Next
+            Assert.Equal(expected.Population.ToString, f.lblPopulation.Text)
+            Assert.Equal((expected.Sums(1) / expected.Population * 100).ToString("0.000") & "%", f.lblNatural.Text)
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
+End Class
