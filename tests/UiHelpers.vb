@@ -36,6 +36,16 @@ Module UiHelpers
     End Sub
 
     ''' <summary>
+    ''' Clicks the first of the base colours in the colour dialog (Mono's own controls), then the button.
+    ''' </summary>
+    Sub PickColor(dialog As Form, button As String)
+        Dim baseColors = dialog.Controls.Cast(Of Control).First(Function(c) c.GetType().Name = "BaseColorControl")
+        Dim swatch = baseColors.Controls.Cast(Of Control).First(Function(c) c.GetType().Name = "SmallColorControl" AndAlso c.Top < 160)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(swatch, {EventArgs.Empty})
+        ClickButton(dialog, button)
+    End Sub
+
+    ''' <summary>
     ''' Reads the shipped database apart from the program: the sums of the fifteen cause columns of
     ''' one jurisdiction and year, empty cells left out, the number of its rows, and its population.
     ''' </summary>
