@@ -11,9 +11,9 @@ Public Class StartTests
             Assert.Equal("2020", f.cbYear.SelectedItem)
 
             Dim expected = FromDatabase("United States", 2020)
-            Assert.Equal(expected.Rows, f.dgv.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Assert.Equal(expected.Rows, GridRows(f))
             For i As Integer = 0 To 14
-                Assert.Equal(expected.Sums(i).ToString, f.Controls.Find("lblTotal" & i, True)(0).Text)
+                Assert.Equal(expected.Sums(i).ToString, LabelText(f, "lblTotal" & i))
             Next
             Assert.Equal(expected.Population.ToString, f.lblPopulation.Text)
             Assert.Equal((expected.Sums(1) / expected.Population * 100).ToString("0.000") & "%", f.lblNatural.Text)

@@ -1,13 +1,5 @@
 Public Class TabTests
 
-    Private Shared Function Label(f As Form1, name As String) As String
-        Return f.Controls.Find(name, True)(0).Text
-    End Function
-
-    Private Shared Function GridRows(f As Form1) As Integer
-        Return f.dgv.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
-    End Function
-
     <Fact>
     Sub JurisdictionByYearShowsTotalsPopulationAndShares()
         Dim f = ShowForm1()
@@ -20,7 +12,7 @@ Public Class TabTests
             Dim share = Function(n As Long) (n / texas.Population * 100).ToString("0.000") & "%"
             Assert.Equal(texas.Rows, GridRows(f))
             For i As Integer = 0 To 14
-                Assert.Equal(t(i).ToString, Label(f, "lblTotal" & i))
+                Assert.Equal(t(i).ToString, LabelText(f, "lblTotal" & i))
             Next
             Assert.Equal((t(0) - t(1)).ToString, f.lblTotal15.Text)
             Assert.Equal(texas.Population.ToString, f.lblPopulation.Text)
@@ -49,9 +41,9 @@ Public Class TabTests
             For i As Integer = 0 To 15
                 Dim l = If(i = 15, low.Sums(0) - low.Sums(1), low.Sums(i))
                 Dim h = If(i = 15, high.Sums(0) - high.Sums(1), high.Sums(i))
-                Assert.Equal(l.ToString, Label(f, "lblLowTotal" & i))
-                Assert.Equal(h.ToString, Label(f, "lblHighTotal" & i))
-                Assert.Equal(((h - l) / h * 100).ToString("0.00"), Label(f, "lblChange" & i))
+                Assert.Equal(l.ToString, LabelText(f, "lblLowTotal" & i))
+                Assert.Equal(h.ToString, LabelText(f, "lblHighTotal" & i))
+                Assert.Equal(((h - l) / h * 100).ToString("0.00"), LabelText(f, "lblChange" & i))
             Next
         Finally
             f.Dispose()

@@ -31,6 +31,15 @@ Module UiHelpers
         t.Start()
     End Sub
 
+    Function LabelText(f As Form1, name As String) As String
+        Return f.Controls.Find(name, True)(0).Text
+    End Function
+
+    ''' <summary>The grid's rows, less the empty row for a new entry.</summary>
+    Function GridRows(f As Form1) As Integer
+        Return f.dgv.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+    End Function
+
     Sub ClickButton(dialog As Form, text As String)
         dialog.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
     End Sub
