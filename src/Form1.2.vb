@@ -2,7 +2,7 @@ Imports System.Data.SQLite
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Const DBNAME As String = "Weekly_Deaths.db"
+    Private Shared ReadOnly DBNAME As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Weekly_Deaths.db")
 
     Private data As New SQLiteData(DBNAME)
 
@@ -153,9 +153,9 @@ Partial Public Class Form1
     ''' current user's settings.
     ''' </summary>
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        'Save locations
-        SaveSetting(Application.ProductName, "Form", "Top", Me.Top.ToString)
-        SaveSetting(Application.ProductName, "Form", "Left", Me.Left.ToString)
+        'Save locations (a minimized window saves those it restores to)
+        SaveSetting(Application.ProductName, "Form", "Top", If(Me.WindowState = FormWindowState.Minimized, Me.RestoreBounds.Top, Me.Top).ToString)
+        SaveSetting(Application.ProductName, "Form", "Left", If(Me.WindowState = FormWindowState.Minimized, Me.RestoreBounds.Left, Me.Left).ToString)
 
         'Save Colors
         SaveSetting(Application.ProductName, "Form", "ForeColor", Me.ForeColor.ToArgb.ToString)
@@ -224,8 +224,8 @@ Partial Public Class Form1
     Private Sub CBJursidictgion_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles cbYear.SelectedIndexChanged, cbJursidictgion.SelectedIndexChanged
 
-        ' Both index events share this handler. It ignores changes until a year and a jurisdiction
-        ' are both selected.
+        ' Both index events, and a switch back to the first tab, share this handler. It ignores
+        ' changes until a year and a jurisdiction are both selected.
         If cbYear.SelectedIndex = -1 Or cbJursidictgion.SelectedIndex = -1 Then
             Exit Sub
         End If
@@ -350,7 +350,7 @@ Partial Public Class Form1
         ' new one loads.
         dgv.DataSource = Nothing
         If TabControl1.SelectedIndex = 0 Then
-            ProcessNewData()
+            CBJursidictgion_SelectedIndexChanged(sender, e)
         Else
             ProcessCompareData()
         End If

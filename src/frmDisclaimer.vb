@@ -1,8 +1,8 @@
 Public Class frmDisclaimer
 
     Private Sub frmDisclaimer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The path is relative to the working directory.
-        RichTextBox1.LoadFile("mortality.rtf")
+        ' The file ships beside the program, whatever the working directory.
+        RichTextBox1.LoadFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "mortality.rtf"))
         RichTextBox1.BackColor = Color.White
     End Sub
 

@@ -78,6 +78,7 @@ Public Class MenuTests
     Sub DisclaimerShowsMortalityRtfWithTheDataLink()
         Dim f = ShowForm1()
         Try
+            Environment.CurrentDirectory = Path.GetTempPath()
             Dim text As String = Nothing
             AnswerNextDialog(Sub(d)
                                  text = CType(d, frmDisclaimer).RichTextBox1.Text

@@ -22,4 +22,20 @@ Public Class StartTests
         End Try
     End Sub
 
+    <Fact>
+    Sub StartedFromAnotherFolderItOpensTheDatabaseBesideIt()
+        ' A shortcut or another program may start it in any working folder.
+        Environment.CurrentDirectory = Path.GetTempPath()
+        File.Delete("Weekly_Deaths.db")
+        Dim f As New Form1()
+        Try
+            Assert.False(File.Exists("Weekly_Deaths.db"))
+            f.Show()
+            Application.DoEvents()
+            Assert.Equal(FromDatabase("United States", 2020).Population.ToString, f.lblPopulation.Text)
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
 End Class
