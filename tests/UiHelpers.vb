@@ -6,8 +6,8 @@
 Module UiHelpers
 
     ''' <summary>
-    ''' Makes and shows Form1 in the output folder, where the program opens Weekly_Deaths.db and
-    ''' mortality.rtf, as My.Application does with its main form.
+    ''' Makes and shows Form1 from the output folder, whatever folder an earlier test moved to, as
+    ''' My.Application does with its main form.
     ''' </summary>
     Function ShowForm1() As Form1
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
