@@ -10,7 +10,7 @@ Partial Class Form1
     Friend WithEvents Label1 As Label
     Friend WithEvents Label2 As Label
     Friend WithEvents cbYear As ComboBox
-    Friend WithEvents cbJursidictgion As ComboBox
+    Friend WithEvents cbJurisdiction As ComboBox
     Friend WithEvents Label3 As Label
     Friend WithEvents Label4 As Label
     Friend WithEvents Label5 As Label
@@ -45,7 +45,7 @@ Partial Class Form1
     Friend WithEvents Label8 As Label
     Friend WithEvents Label9 As Label
     Friend WithEvents cbLowYear As ComboBox
-    Friend WithEvents cbJursidictgion1 As ComboBox
+    Friend WithEvents cbJurisdiction1 As ComboBox
     Friend WithEvents Label10 As Label
     Friend WithEvents Label11 As Label
     Friend WithEvents Label12 As Label

@@ -134,12 +134,12 @@ Partial Public Class Form1
             Jurisdiction_list.Add(dr(0))
         Next
 
-        cbJursidictgion.Items.AddRange(Jurisdiction_list.ToArray)
-        cbJursidictgion1.Items.AddRange(Jurisdiction_list.ToArray)
+        cbJurisdiction.Items.AddRange(Jurisdiction_list.ToArray)
+        cbJurisdiction1.Items.AddRange(Jurisdiction_list.ToArray)
         ' Setting the jurisdiction first leaves the year unselected, so the shared handler exits.
         ' Setting the year then triggers the first load. If "United States" is not in the list, no
         ' data loads until the user picks a jurisdiction.
-        cbJursidictgion.SelectedItem = "United States"
+        cbJurisdiction.SelectedItem = "United States"
         cbYear.SelectedItem = "2020"
 
         ' The comparison year lists copy the single-year list. Every item must be a String for the
@@ -164,7 +164,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ProcessNewData()
-        Dim Jurisdiction As String = cbJursidictgion.SelectedItem
+        Dim Jurisdiction As String = cbJurisdiction.SelectedItem
         Dim Year As String = cbYear.SelectedItem
 
         ' Single quotes in the jurisdiction are doubled so names containing an apostrophe stay
@@ -208,7 +208,7 @@ Partial Public Class Form1
         ' 1,000,000 * 100 shows "0.280%". A population of zero yields Infinity or NaN text instead
         ' of an exception.
         lblNatural.Text = (total(1) / population * 100).ToString("0.000") & "%"
-        lblUnNatrual.Text = ((total(0) - total(1)) / population * 100).ToString("0.000") & "%"
+        lblUnNatural.Text = ((total(0) - total(1)) / population * 100).ToString("0.000") & "%"
 
         lblAlzheimers.Text = (total(5) / population * 100).ToString("0.000") & "%"
         lblFlu.Text = (total(6) / population * 100).ToString("0.000") & "%"
@@ -217,16 +217,16 @@ Partial Public Class Form1
         lblHeart.Text = (total(11) / population * 100).ToString("0.000") & "%"
         lblCovidUnder.Text = (total(14) / population * 100).ToString("0.000") & "%"
         lblCovidMultiple.Text = (total(13) / population * 100).ToString("0.000") & "%"
-        lblCOVIDATotal.Text = ((total(13) + total(14)) / population * 100).ToString("0.000") & "%"
+        lblCovidTotal.Text = ((total(13) + total(14)) / population * 100).ToString("0.000") & "%"
 
     End Sub
 
-    Private Sub CBJursidictgion_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-        Handles cbYear.SelectedIndexChanged, cbJursidictgion.SelectedIndexChanged
+    Private Sub CBJurisdiction_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles cbYear.SelectedIndexChanged, cbJurisdiction.SelectedIndexChanged
 
         ' Both index events, and a switch back to the first tab, share this handler. It ignores
         ' changes until a year and a jurisdiction are both selected.
-        If cbYear.SelectedIndex = -1 Or cbJursidictgion.SelectedIndex = -1 Then
+        If cbYear.SelectedIndex = -1 Or cbJurisdiction.SelectedIndex = -1 Then
             Exit Sub
         End If
 
@@ -236,11 +236,11 @@ Partial Public Class Form1
     Private Sub ProcessCompareData()
         ' The Compare button and tab switches both call this method, so it returns until all three
         ' selections exist.
-        If cbHighYear.SelectedIndex = -1 Or cbLowYear.SelectedIndex = -1 Or cbJursidictgion1.SelectedIndex = -1 Then
+        If cbHighYear.SelectedIndex = -1 Or cbLowYear.SelectedIndex = -1 Or cbJurisdiction1.SelectedIndex = -1 Then
             Exit Sub
         End If
 
-        Dim Jurisdiction As String = cbJursidictgion1.SelectedItem
+        Dim Jurisdiction As String = cbJurisdiction1.SelectedItem
         Dim LowYear As String = cbLowYear.SelectedItem
         Dim HighYear As String = cbHighYear.SelectedItem
 
@@ -252,7 +252,7 @@ Partial Public Class Form1
         lblLowYear2.Text = LowYear
         lblLowYear3.Text = LowYear
 
-        Dim lotal(15) As Integer
+        Dim ltotal(15) As Integer
         Dim htotal(15) As Integer
         Dim change(15) As Double
 
@@ -270,7 +270,7 @@ Partial Public Class Form1
                 ' high totals stay zero.
                 If dr(1).ToString = LowYear Then
                     If IsNumeric(dr(i + 4).ToString) Then
-                        lotal(i) += CInt(dr(i + 4).ToString)
+                        ltotal(i) += CInt(dr(i + 4).ToString)
                     End If
                 Else
                     If IsNumeric(dr(i + 4).ToString) Then
@@ -281,20 +281,20 @@ Partial Public Class Form1
         Next
 
         ' Slot 15 is derived for each year in the same way as on the single-year tab.
-        lotal(15) = lotal(0) - lotal(1)
+        ltotal(15) = ltotal(0) - ltotal(1)
         htotal(15) = htotal(0) - htotal(1)
 
         For i As Integer = 0 To 15
             ' The change is relative to the high year, not the low one. For example, low 100 and
             ' high 120 give (120 - 100) / 120 * 100 = 16.67. A high total of zero gives Infinity
             ' or NaN.
-            change(i) = ((htotal(i) - lotal(i)) / htotal(i)) * 100
+            change(i) = ((htotal(i) - ltotal(i)) / htotal(i)) * 100
         Next
 
         For i As Integer = 0 To 15
             Labels_Change(i).Text = change(i).ToString("0.00")
             Labels_HighYear(i).Text = htotal(i).ToString
-            Labels_LowYear(i).Text = lotal(i).ToString
+            Labels_LowYear(i).Text = ltotal(i).ToString
         Next
     End Sub
 
@@ -308,7 +308,7 @@ Partial Public Class Form1
         frmabout.ShowDialog(Me)
     End Sub
 
-    Private Sub ForgroundColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForgroundColorToolStripMenuItem.Click
+    Private Sub ForegroundColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForegroundColorToolStripMenuItem.Click
         Dim cd As New ColorDialog()
 
         cd.Color = Me.ForeColor
@@ -350,7 +350,7 @@ Partial Public Class Form1
         ' new one loads.
         dgv.DataSource = Nothing
         If TabControl1.SelectedIndex = 0 Then
-            CBJursidictgion_SelectedIndexChanged(sender, e)
+            CBJurisdiction_SelectedIndexChanged(sender, e)
         Else
             ProcessCompareData()
         End If

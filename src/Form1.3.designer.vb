@@ -57,7 +57,7 @@ Partial Class Form1
     Friend WithEvents Label28 As Label
     Friend WithEvents lblNatural As Label
     Friend WithEvents lbl51 As Label
-    Friend WithEvents lblUnNatrual As Label
+    Friend WithEvents lblUnNatural As Label
     Friend WithEvents Label37 As Label
     Friend WithEvents lblFlu As Label
     Friend WithEvents lbl40 As Label
@@ -71,5 +71,5 @@ Partial Class Form1
     Friend WithEvents Label21 As Label
     Friend WithEvents lblAlzheimers As Label
     Friend WithEvents OptionsToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ForgroundColorToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ForegroundColorToolStripMenuItem As ToolStripMenuItem
 End Class

@@ -6,7 +6,7 @@ Partial Class Form1
     Friend WithEvents Label29 As Label
     Friend WithEvents Label35 As Label
     Friend WithEvents lblCovidMultiple As Label
-    Friend WithEvents lblCOVIDATotal As Label
+    Friend WithEvents lblCovidTotal As Label
     Friend WithEvents Label36 As Label
     Friend WithEvents lblTotal15 As Label
     Friend WithEvents Label38 As Label

@@ -17,7 +17,7 @@ Partial Class Form1
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.cbYear = New System.Windows.Forms.ComboBox()
-        Me.cbJursidictgion = New System.Windows.Forms.ComboBox()
+        Me.cbJurisdiction = New System.Windows.Forms.ComboBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
@@ -56,7 +56,7 @@ Partial Class Form1
         Me.Label28 = New System.Windows.Forms.Label()
         Me.lblNatural = New System.Windows.Forms.Label()
         Me.lbl51 = New System.Windows.Forms.Label()
-        Me.lblUnNatrual = New System.Windows.Forms.Label()
+        Me.lblUnNatural = New System.Windows.Forms.Label()
         Me.Label37 = New System.Windows.Forms.Label()
         Me.lblFlu = New System.Windows.Forms.Label()
         Me.lbl40 = New System.Windows.Forms.Label()
@@ -72,13 +72,13 @@ Partial Class Form1
         Me.Label29 = New System.Windows.Forms.Label()
         Me.Label35 = New System.Windows.Forms.Label()
         Me.lblCovidMultiple = New System.Windows.Forms.Label()
-        Me.lblCOVIDATotal = New System.Windows.Forms.Label()
+        Me.lblCovidTotal = New System.Windows.Forms.Label()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.TableLayoutPanel3 = New System.Windows.Forms.TableLayoutPanel()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.cbLowYear = New System.Windows.Forms.ComboBox()
-        Me.cbJursidictgion1 = New System.Windows.Forms.ComboBox()
+        Me.cbJurisdiction1 = New System.Windows.Forms.ComboBox()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label12 = New System.Windows.Forms.Label()
@@ -155,7 +155,7 @@ Partial Class Form1
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ForgroundColorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ForegroundColorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BackgroundColorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DisclaimerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -248,7 +248,7 @@ Partial Class Form1
         Me.TableLayoutPanel2.Controls.Add(Me.Label1, 0, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.Label2, 0, 2)
         Me.TableLayoutPanel2.Controls.Add(Me.cbYear, 0, 3)
-        Me.TableLayoutPanel2.Controls.Add(Me.cbJursidictgion, 0, 1)
+        Me.TableLayoutPanel2.Controls.Add(Me.cbJurisdiction, 0, 1)
         Me.TableLayoutPanel2.Controls.Add(Me.Label3, 1, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.Label4, 1, 1)
         Me.TableLayoutPanel2.Controls.Add(Me.lblTotal0, 2, 0)
@@ -330,14 +330,14 @@ Partial Class Form1
         Me.cbYear.Size = New System.Drawing.Size(121, 24)
         Me.cbYear.TabIndex = 3
         '
-        'cbJursidictgion
+        'cbJurisdiction
         '
-        Me.cbJursidictgion.Anchor = System.Windows.Forms.AnchorStyles.Left
-        Me.cbJursidictgion.FormattingEnabled = True
-        Me.cbJursidictgion.Location = New System.Drawing.Point(3, 25)
-        Me.cbJursidictgion.Name = "cbJursidictgion"
-        Me.cbJursidictgion.Size = New System.Drawing.Size(180, 24)
-        Me.cbJursidictgion.TabIndex = 4
+        Me.cbJurisdiction.Anchor = System.Windows.Forms.AnchorStyles.Left
+        Me.cbJurisdiction.FormattingEnabled = True
+        Me.cbJurisdiction.Location = New System.Drawing.Point(3, 25)
+        Me.cbJurisdiction.Name = "cbJurisdiction"
+        Me.cbJurisdiction.Size = New System.Drawing.Size(180, 24)
+        Me.cbJurisdiction.TabIndex = 4
         '
         'Label3
         '
@@ -734,7 +734,7 @@ Partial Class Form1
         Me.TableLayoutPanel4.Controls.Add(Me.Label28, 2, 1)
         Me.TableLayoutPanel4.Controls.Add(Me.lblNatural, 2, 2)
         Me.TableLayoutPanel4.Controls.Add(Me.lbl51, 3, 1)
-        Me.TableLayoutPanel4.Controls.Add(Me.lblUnNatrual, 3, 2)
+        Me.TableLayoutPanel4.Controls.Add(Me.lblUnNatural, 3, 2)
         Me.TableLayoutPanel4.Controls.Add(Me.Label37, 5, 1)
         Me.TableLayoutPanel4.Controls.Add(Me.lblFlu, 5, 2)
         Me.TableLayoutPanel4.Controls.Add(Me.lbl40, 6, 1)
@@ -750,7 +750,7 @@ Partial Class Form1
         Me.TableLayoutPanel4.Controls.Add(Me.Label29, 10, 1)
         Me.TableLayoutPanel4.Controls.Add(Me.Label35, 11, 1)
         Me.TableLayoutPanel4.Controls.Add(Me.lblCovidMultiple, 10, 2)
-        Me.TableLayoutPanel4.Controls.Add(Me.lblCOVIDATotal, 11, 2)
+        Me.TableLayoutPanel4.Controls.Add(Me.lblCovidTotal, 11, 2)
         Me.TableLayoutPanel4.Location = New System.Drawing.Point(0, 8)
         Me.TableLayoutPanel4.Name = "TableLayoutPanel4"
         Me.TableLayoutPanel4.RowCount = 3
@@ -827,15 +827,15 @@ Partial Class Form1
         Me.lbl51.TabIndex = 5
         Me.lbl51.Text = "Unnatural"
         '
-        'lblUnNatrual
+        'lblUnNatural
         '
-        Me.lblUnNatrual.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.lblUnNatrual.AutoSize = True
-        Me.lblUnNatrual.Location = New System.Drawing.Point(278, 48)
-        Me.lblUnNatrual.Name = "lblUnNatrual"
-        Me.lblUnNatrual.Size = New System.Drawing.Size(15, 16)
-        Me.lblUnNatrual.TabIndex = 6
-        Me.lblUnNatrual.Text = "0"
+        Me.lblUnNatural.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.lblUnNatural.AutoSize = True
+        Me.lblUnNatural.Location = New System.Drawing.Point(278, 48)
+        Me.lblUnNatural.Name = "lblUnNatural"
+        Me.lblUnNatural.Size = New System.Drawing.Size(15, 16)
+        Me.lblUnNatural.TabIndex = 6
+        Me.lblUnNatural.Text = "0"
         '
         'Label37
         '
@@ -995,15 +995,15 @@ Partial Class Form1
         Me.lblCovidMultiple.TabIndex = 21
         Me.lblCovidMultiple.Text = "0"
         '
-        'lblCOVIDATotal
+        'lblCovidTotal
         '
-        Me.lblCOVIDATotal.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.lblCOVIDATotal.AutoSize = True
-        Me.lblCOVIDATotal.Location = New System.Drawing.Point(1178, 48)
-        Me.lblCOVIDATotal.Name = "lblCOVIDATotal"
-        Me.lblCOVIDATotal.Size = New System.Drawing.Size(15, 16)
-        Me.lblCOVIDATotal.TabIndex = 22
-        Me.lblCOVIDATotal.Text = "0"
+        Me.lblCovidTotal.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.lblCovidTotal.AutoSize = True
+        Me.lblCovidTotal.Location = New System.Drawing.Point(1178, 48)
+        Me.lblCovidTotal.Name = "lblCovidTotal"
+        Me.lblCovidTotal.Size = New System.Drawing.Size(15, 16)
+        Me.lblCovidTotal.TabIndex = 22
+        Me.lblCovidTotal.Text = "0"
         '
         'TabPage2
         '
@@ -1042,7 +1042,7 @@ Partial Class Form1
         Me.TableLayoutPanel3.Controls.Add(Me.Label8, 0, 0)
         Me.TableLayoutPanel3.Controls.Add(Me.Label9, 0, 2)
         Me.TableLayoutPanel3.Controls.Add(Me.cbLowYear, 0, 3)
-        Me.TableLayoutPanel3.Controls.Add(Me.cbJursidictgion1, 0, 1)
+        Me.TableLayoutPanel3.Controls.Add(Me.cbJurisdiction1, 0, 1)
         Me.TableLayoutPanel3.Controls.Add(Me.Label10, 2, 1)
         Me.TableLayoutPanel3.Controls.Add(Me.Label11, 2, 2)
         Me.TableLayoutPanel3.Controls.Add(Me.lblLowTotal0, 3, 1)
@@ -1164,14 +1164,14 @@ Partial Class Form1
         Me.cbLowYear.Size = New System.Drawing.Size(121, 24)
         Me.cbLowYear.TabIndex = 3
         '
-        'cbJursidictgion1
+        'cbJurisdiction1
         '
-        Me.cbJursidictgion1.Anchor = System.Windows.Forms.AnchorStyles.Left
-        Me.cbJursidictgion1.FormattingEnabled = True
-        Me.cbJursidictgion1.Location = New System.Drawing.Point(3, 25)
-        Me.cbJursidictgion1.Name = "cbJursidictgion1"
-        Me.cbJursidictgion1.Size = New System.Drawing.Size(180, 24)
-        Me.cbJursidictgion1.TabIndex = 4
+        Me.cbJurisdiction1.Anchor = System.Windows.Forms.AnchorStyles.Left
+        Me.cbJurisdiction1.FormattingEnabled = True
+        Me.cbJurisdiction1.Location = New System.Drawing.Point(3, 25)
+        Me.cbJurisdiction1.Name = "cbJurisdiction1"
+        Me.cbJurisdiction1.Size = New System.Drawing.Size(180, 24)
+        Me.cbJurisdiction1.TabIndex = 4
         '
         'Label10
         '
@@ -2027,17 +2027,17 @@ Partial Class Form1
         '
         'OptionsToolStripMenuItem
         '
-        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ForgroundColorToolStripMenuItem, Me.BackgroundColorToolStripMenuItem})
+        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ForegroundColorToolStripMenuItem, Me.BackgroundColorToolStripMenuItem})
         Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
         Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(61, 20)
         Me.OptionsToolStripMenuItem.Text = "Options"
         '
-        'ForgroundColorToolStripMenuItem
+        'ForegroundColorToolStripMenuItem
         '
-        Me.ForgroundColorToolStripMenuItem.Image = My.Resources.Resources.gnome_graphics
-        Me.ForgroundColorToolStripMenuItem.Name = "ForgroundColorToolStripMenuItem"
-        Me.ForgroundColorToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
-        Me.ForgroundColorToolStripMenuItem.Text = "Forground Color"
+        Me.ForegroundColorToolStripMenuItem.Image = My.Resources.Resources.gnome_graphics
+        Me.ForegroundColorToolStripMenuItem.Name = "ForegroundColorToolStripMenuItem"
+        Me.ForegroundColorToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
+        Me.ForegroundColorToolStripMenuItem.Text = "Forground Color"
         '
         'BackgroundColorToolStripMenuItem
         '

@@ -27,7 +27,7 @@ Public Class MenuTests
         Try
             Dim fore = f.ForeColor
             AnswerNextDialog(Sub(d) PickColor(d, "OK"))
-            f.ForgroundColorToolStripMenuItem.PerformClick()
+            f.ForegroundColorToolStripMenuItem.PerformClick()
             Assert.NotEqual(fore, f.ForeColor)
             AssertColors(f, f.ForeColor, f.BackColor)
 
@@ -47,7 +47,7 @@ Public Class MenuTests
         Try
             Dim fore = f.ForeColor, back = f.BackColor
             AnswerNextDialog(Sub(d) PickColor(d, "Cancel"))
-            f.ForgroundColorToolStripMenuItem.PerformClick()
+            f.ForegroundColorToolStripMenuItem.PerformClick()
             AnswerNextDialog(Sub(d) PickColor(d, "Cancel"))
             f.BackgroundColorToolStripMenuItem.PerformClick()
             AssertColors(f, fore, back)

@@ -5,9 +5,9 @@ Public Class StartTests
         Dim f = ShowForm1()
         Try
             Dim jurisdictions = {"California", "Texas", "United States"}
-            Assert.Equal(jurisdictions, f.cbJursidictgion.Items.Cast(Of String).OrderBy(Function(j) j))
-            Assert.Equal(jurisdictions, f.cbJursidictgion1.Items.Cast(Of String).OrderBy(Function(j) j))
-            Assert.Equal("United States", f.cbJursidictgion.SelectedItem)
+            Assert.Equal(jurisdictions, f.cbJurisdiction.Items.Cast(Of String).OrderBy(Function(j) j))
+            Assert.Equal(jurisdictions, f.cbJurisdiction1.Items.Cast(Of String).OrderBy(Function(j) j))
+            Assert.Equal("United States", f.cbJurisdiction.SelectedItem)
             Assert.Equal("2020", f.cbYear.SelectedItem)
 
             Dim expected = FromDatabase("United States", 2020)

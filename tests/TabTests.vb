@@ -4,7 +4,7 @@ Public Class TabTests
     Sub JurisdictionByYearShowsTotalsPopulationAndShares()
         Dim f = ShowForm1()
         Try
-            f.cbJursidictgion.SelectedItem = "Texas"
+            f.cbJurisdiction.SelectedItem = "Texas"
             f.cbYear.SelectedItem = "2020"
 
             Dim texas = FromDatabase("Texas", 2020)
@@ -17,7 +17,7 @@ Public Class TabTests
             Assert.Equal((t(0) - t(1)).ToString, f.lblTotal15.Text)
             Assert.Equal(texas.Population.ToString, f.lblPopulation.Text)
             Assert.Equal({share(t(1)), share(t(0) - t(1)), share(t(5)), share(t(6)), share(t(7)), share(t(8)), share(t(11)), share(t(14)), share(t(13)), share(t(13) + t(14))},
-                         {f.lblNatural.Text, f.lblUnNatrual.Text, f.lblAlzheimers.Text, f.lblFlu.Text, f.lblLowerRespiratory.Text, f.lblOtherRespiratory.Text, f.lblHeart.Text, f.lblCovidUnder.Text, f.lblCovidMultiple.Text, f.lblCOVIDATotal.Text})
+                         {f.lblNatural.Text, f.lblUnNatural.Text, f.lblAlzheimers.Text, f.lblFlu.Text, f.lblLowerRespiratory.Text, f.lblOtherRespiratory.Text, f.lblHeart.Text, f.lblCovidUnder.Text, f.lblCovidMultiple.Text, f.lblCovidTotal.Text})
         Finally
             f.Dispose()
         End Try
@@ -28,7 +28,7 @@ Public Class TabTests
         Dim f = ShowForm1()
         Try
             f.TabControl1.SelectedIndex = 1
-            f.cbJursidictgion1.SelectedItem = "California"
+            f.cbJurisdiction1.SelectedItem = "California"
             f.cbLowYear.SelectedItem = "2019"
             f.cbHighYear.SelectedItem = "2020"
             f.Button1.PerformClick()
@@ -55,10 +55,10 @@ Public Class TabTests
         ' California 2016 has one suppressed Septicemia count, and no COVID-19 counts before 2020.
         Dim f = ShowForm1()
         Try
-            f.cbJursidictgion.SelectedItem = "California"
+            f.cbJurisdiction.SelectedItem = "California"
             f.cbYear.SelectedItem = "2016"
             f.TabControl1.SelectedIndex = 1
-            f.cbJursidictgion1.SelectedItem = "California"
+            f.cbJurisdiction1.SelectedItem = "California"
             f.cbLowYear.SelectedItem = "2016"
             f.cbHighYear.SelectedItem = "2017"
             f.Button1.PerformClick()
@@ -76,7 +76,7 @@ Public Class TabTests
         Dim f = ShowForm1()
         Try
             f.TabControl1.SelectedIndex = 1
-            f.cbJursidictgion1.SelectedItem = "Texas"
+            f.cbJurisdiction1.SelectedItem = "Texas"
             f.cbLowYear.SelectedItem = "2018"
             f.cbHighYear.SelectedItem = "2018"
             f.Button1.PerformClick()
@@ -94,7 +94,7 @@ Public Class TabTests
     Sub AnIncompleteComparisonChangesNothingAndTabSwitchesShowTheChosenTab()
         Dim f = ShowForm1()
         Try
-            f.cbJursidictgion1.SelectedItem = "Texas"
+            f.cbJurisdiction1.SelectedItem = "Texas"
             f.cbLowYear.SelectedItem = "2019"
             f.TabControl1.SelectedIndex = 1
             Assert.Null(f.dgv.DataSource)
