@@ -39,8 +39,6 @@ Class SQLiteData
             reader.Close()
 
         Catch ex As Exception
-            Dim errors As DataRow()
-            errors = dt.GetErrors()
             MessageBox.Show(ex.Message, "Exception", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         End Try
