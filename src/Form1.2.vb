@@ -95,7 +95,7 @@ Partial Public Class Form1
         Labels_Change(14) = lblChange14
         Labels_Change(15) = lblChange15
 
-        'Set the menu stip
+        'Set the menu strip
         MenuStrip1.Renderer = New clsMenuRenderer()
     End Sub
 
